@@ -221,6 +221,7 @@ Public Class RAGIONAMENTO
             rispostaUtente = UCase(rispostaUtente)
             If rispostaUtente = "C" Then
                 Application.Exit()
+                Exit Sub
             End If
             ' "PROVA" is not a special answer. It only turns demo mode on, then falls through to
             ' the demo branch below and passes the current question.
@@ -521,6 +522,7 @@ Public Class RAGIONAMENTO
             risposta = datox
             domSingola = "Scrivi la parola scomparsa   " + vbCrLf + "nella casella"
             controllo()
+            If rispostaUtente = "C" Then Exit Sub
             lblDatox.BackColor = Color.Orange
             lblDatox.Text = datox
             LblDatoy.Visible = True
@@ -529,6 +531,7 @@ Public Class RAGIONAMENTO
             risposta = datoy
             domSingola = "Scrivi la parola scomparsa   " + vbCrLf + "nella casella"
             controllo()
+            If rispostaUtente = "C" Then Exit Sub
             LblDatoy.BackColor = Color.Orange
             LblDatoy.Text = datoy
             LblDato1.Text = dato1
@@ -538,6 +541,7 @@ Public Class RAGIONAMENTO
             risposta = dato1
             domSingola = "Scrivi la parola scomparsa   " + vbCrLf + "nella casella"
             controllo()
+            If rispostaUtente = "C" Then Exit Sub
             LblDato1.Text = dato1
             LblDato1.BackColor = Color.Orange
             LblDatoy2.Visible = True
@@ -546,6 +550,7 @@ Public Class RAGIONAMENTO
             risposta = datoy
             domSingola = "Scrivi la parola scomparsa   " + vbCrLf + "nella casella"
             controllo()
+            If rispostaUtente = "C" Then Exit Sub
             LblDatoy2.BackColor = Color.PapayaWhip
             LblDatoy2.Text = datoy
             LblDato2.Visible = True
@@ -554,6 +559,7 @@ Public Class RAGIONAMENTO
             risposta = dato2
             domSingola = "Scrivi la parola scomparsa   " + vbCrLf + "nella casella"
             controllo()
+            If rispostaUtente = "C" Then Exit Sub
             LblDato2.BackColor = Color.PapayaWhip
             LblDato2.Text = dato2
             LblDato3.Visible = True
@@ -562,6 +568,7 @@ Public Class RAGIONAMENTO
             risposta = dato3
             domSingola = "Scrivi la parola scomparsa   " + vbCrLf + "nella casella"
             controllo()
+            If rispostaUtente = "C" Then Exit Sub
             LblDato3.BackColor = Color.PapayaWhip
             LblDato3.Text = dato3
 
@@ -588,25 +595,30 @@ Public Class RAGIONAMENTO
         domSingola = "Scegli la parola giusta   " + vbCrLf + "nella nomenclatura a destra" + vbCrLf + "per " + dato3
         risposta = "fattore"
         controllo()
+        If rispostaUtente = "C" Then Exit Sub
 
 
         domSingola = "Scegli la parola giusta   " + vbCrLf + "nella nomenclatura a destra" + vbCrLf + "per " + dato2
         risposta = "fattore"
         controllo()
+        If rispostaUtente = "C" Then Exit Sub
 
         domSingola = "Scegli la parola giusta   " + vbCrLf + "nella nomenclatura a destra" + vbCrLf + "per " + datoy
         risposta = "prodotto"
         controllo()
+        If rispostaUtente = "C" Then Exit Sub
         ' The same three quantities are then read as a division, so the answers change from
         ' fattore/prodotto to dividendo/divisore/quoto.
         Label1.Text = (datoy + " : " + dato3 + " = " + dato2)
         domSingola = "Scegli la parola giusta   " + vbCrLf + "nella nomenclatura a destra" + vbCrLf + "per " + datoy
         risposta = "dividendo"
         controllo()
+        If rispostaUtente = "C" Then Exit Sub
 
         domSingola = "Scegli la parola giusta   " + vbCrLf + "nella nomenclatura a destra" + vbCrLf + "per " + dato2
         risposta = "quoto"
         controllo()
+        If rispostaUtente = "C" Then Exit Sub
         domSingola = "Scegli la parola giusta   " + vbCrLf + "nella nomenclatura a destra" + vbCrLf + "per " + dato3
         risposta = "divisore"
         controllo()
