@@ -50,7 +50,10 @@ Public Class Form1
     Dim numCar As Integer
     Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged
         If (prova = 1) Then
-            TextBox1.Text = testo
+            ' Before the start button the box is only emptied: testo is still unset, and setting
+            ' Text to Nothing would raise TextChanged again without end.
+            TextBox1.Text = ""
+            Return
         Else
             testoMio = (TextBox1.Text)
             numCar = testoMio.Length

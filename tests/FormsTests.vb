@@ -26,6 +26,9 @@ Public Class FormsTests
     <Fact>
     Public Sub Form1_copy_of_the_problem_opens_esamedati()
         Dim form = Pupil.Open(Of Form1)()
+        Pupil.Type(form.TextBox1, "G")
+        Assert.Equal("", form.TextBox1.Text)
+        Assert.Empty(Pupil.Messages)
         form.BtnAvvio.PerformClick()
         Assert.StartsWith("Giorgio ha 200 kg", form.LbltESTO.Text)
         Assert.True(form.BtnCopiatesto.Visible)
