@@ -158,15 +158,13 @@ Public Class esamedati
 
         End If
         If TextBox3.Text = testo Then
-            MessageBox.Show("testo completato") : TextBox4.Visible = True : Button1.Text = attenzione & Chr(13) & Chr(10) & "Copia il dato n.4 "
+            MessageBox.Show("testo completato") : TextBox4.Visible = True : Button1.Text = attenzione & Chr(13) & Chr(10) & "Copia il dato n.4 " : TextBox4.Focus()
 
         End If
 
         If prova = 1 Then
             TextBox1.Text = testo
         End If
-
-        TextBox4.Focus()
 
 
     End Sub
@@ -320,13 +318,15 @@ Public Class esamedati
 
         If TextBox1.Text <> nuovaStringa Then
             MessageBox.Show("errato")
-            ' Writing Text here raises TextChanged again; the nested pass sees a correct prefix
-            ' and stays silent, so the pupil's wrong character is removed before the next message.
-            ' This is the only box that undoes the mistake; the others only warn.
+            ' Writing Text here raises TextChanged again; the nested pass sees a correct prefix,
+            ' so the pupil's wrong character is replaced by the right one before the next message.
+            ' When that prefix is the whole datum, the nested pass completes the step, so this
+            ' pass does not. This is the only box that undoes the mistake; the others only warn.
             TextBox1.Text = nuovaStringa
+            ' Setting Text puts the caret at the start; the pupil goes on typing at the end.
+            TextBox1.SelectionStart = TextBox1.Text.Length
             MessageBox.Show("Continua, ho corretto l'errore")
-        End If
-        If TextBox1.Text = testo Then
+        ElseIf TextBox1.Text = testo Then
             MessageBox.Show("testo completato") : TextBox3.Visible = False : TextBox2.Visible = True : TextBox2.Focus()
             Button1.Text = attenzione & Chr(13) & Chr(10) & "Copia il dato n.2 "
 

@@ -57,6 +57,7 @@ Public Class FormsTests
         Pupil.Type(form.TextBox1, "kg x")
         Assert.Equal({"errato", "Continua, ho corretto l'errore"}, Pupil.Messages)
         Assert.Equal("kg M", form.TextBox1.Text)
+        Assert.Equal(4, form.TextBox1.SelectionStart)
         Pupil.Type(form.TextBox1, "ELE VERDI")
         Assert.True(form.TextBox2.Visible)
         Assert.EndsWith("dato n.2 ", form.Button1.Text)
