@@ -239,7 +239,8 @@ Public Class RAGIONAMENTO
                     rispostaUtente = risposta
 
                 End If
-                If rispostaUtente = risposta Or rispostaUtente = risposta1 Then
+                ' Equals: with =, the unset risposta1 (Nothing) would match an empty answer.
+                If rispostaUtente = risposta Or rispostaUtente.Equals(risposta1) Then
 
                     MessageBox.Show("GIUSTO ")
                     Exit Do
