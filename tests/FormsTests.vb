@@ -136,7 +136,7 @@ Public Class FormsTests
 
     <Fact>
     Public Sub Ragionamento_questions_until_esco()
-        Dim form = AskQuestions(DialogResult.No, "sottrazione", "", "Addizione", "x=y+200", "moltiplicazione", "y=46*6",
+        Dim form = AskQuestions(DialogResult.No, "", "sottrazione", "Addizione", "x=y+200", "moltiplicazione", "y=46*6",
                                 "276", "276", "276", "476", "476", "276", "200", "6", "46", "276", "200", "6", "46",
                                 "più", "PER", "diviso", "meno", "meno", "diviso",
                                 "kg MELE", "kg mele rosse", "kg MELE VERDI", "kg MELE ROSSE", "CASSE MELE ROSSE", "kg MELE ROSSE/CASSA",
@@ -146,7 +146,7 @@ Public Class FormsTests
         Assert.Equal(Pupil.Questions(0), Pupil.Questions(2))
         Assert.Equal({" ERRATO", " ERRATO"}, Pupil.Messages.Skip(1).Take(2))
         Assert.Equal(2, Pupil.Messages.Where(Function(m) m = " ERRATO").Count())
-        Assert.EndsWith("ADDIZIONE" & vbCrLf & "tu hai scritto " & vbCrLf, form.LblCrrezione.Text)
+        Assert.Contains("ADDIZIONE" & vbCrLf & "tu hai scritto " & vbCrLf & "SOTTRAZIONE", form.LblCrrezione.Text)
         Assert.Equal(35, Pupil.Messages.Where(Function(m) m = "GIUSTO ").Count())
         Assert.True(form.btnEsco.Visible)
 
