@@ -55,13 +55,13 @@ Public Class Form1
             TextBox1.Text = ""
             Return
         Else
-            testoMio = (TextBox1.Text)
+            testoMio = TextBox1.Text
             numCar = testoMio.Length
             ' Prefix of the problem text as long as the typed text; Math.Min keeps Substring in
             ' range when typing runs past the end. Example: 10 typed characters are compared with
             ' the first 10 of testo.
-            Dim twoCharactersOnly As String = testo.Substring(0, Math.Min(numCar, testo.Length))
-            If (TextBox1.Text <> twoCharactersOnly) Then
+            Dim nuovaStringa As String = testo.Substring(0, Math.Min(numCar, testo.Length))
+            If (TextBox1.Text <> nuovaStringa) Then
                 LblErrore.Visible = True
                 LblErrore.Text = "ERRORE"
                 MessageBox.Show("errato")
@@ -72,7 +72,7 @@ Public Class Form1
                 LblErrore.Visible = False
             End If
             ' Only an exact copy of the whole text gets past here.
-            If ((TextBox1.Text <> testo)) Then
+            If (TextBox1.Text <> testo) Then
                 Return
             End If
             TextBox1.Visible = False
