@@ -36,12 +36,12 @@ Public Class esamedati
         Label1.Visible = True
         LblDati.Visible = True
 
-        Label1.Text = frase1 + " " & Chr(13) & Chr(10) & frase2
-        LblDati.Text = dato1 & Chr(13) & Chr(10) & dato2 & Chr(13) & Chr(10) & dato3 & Chr(13) & Chr(10) & datoy & Chr(13) & Chr(10) & datox
-        LblDati.Text = " DATI DEL PROBLEMA " & Chr(13) & Chr(10) & Chr(13) & Chr(10) & LblDati.Text
+        Label1.Text = frase1 + " " & vbCrLf & frase2
+        LblDati.Text = dato1 & vbCrLf & dato2 & vbCrLf & dato3 & vbCrLf & datoy & vbCrLf & datox
+        LblDati.Text = " DATI DEL PROBLEMA " & vbCrLf & vbCrLf & LblDati.Text
         Button1.Visible = True
         numerodato = 1
-        Button1.Text = attenzione & Chr(13) & Chr(10) & "Copia il dato n.1 "
+        Button1.Text = attenzione & vbCrLf & "Copia il dato n.1 "
         TextBox1.Visible = True
         TextBox2.Visible = False
         TextBox3.Visible = False
@@ -101,7 +101,7 @@ Public Class esamedati
         ' retyping the last character, so the message and the step change can repeat.
         If TextBox4.Text = testo Then
             ' Visible is set before Focus because a hidden box cannot take focus.
-            MessageBox.Show("testo completato") : TextBox5.Visible = True : Button1.Text = attenzione & Chr(13) & Chr(10) & "Copia il dato n.5 " : TextBox5.Focus()
+            MessageBox.Show("testo completato") : TextBox5.Visible = True : Button1.Text = attenzione & vbCrLf & "Copia il dato n.5 " : TextBox5.Focus()
         End If
 
         If prova = 1 Then
@@ -128,7 +128,7 @@ Public Class esamedati
 
         End If
         If TextBox2.Text = testo Then
-            MessageBox.Show("testo completato") : TextBox3.Visible = True : Button1.Text = attenzione & Chr(13) & Chr(10) & "Copia il dato n.3 " : TextBox3.Focus()
+            MessageBox.Show("testo completato") : TextBox3.Visible = True : Button1.Text = attenzione & vbCrLf & "Copia il dato n.3 " : TextBox3.Focus()
         End If
 
         If prova = 1 Then
@@ -158,7 +158,7 @@ Public Class esamedati
 
         End If
         If TextBox3.Text = testo Then
-            MessageBox.Show("testo completato") : TextBox4.Visible = True : Button1.Text = attenzione & Chr(13) & Chr(10) & "Copia il dato n.4 " : TextBox4.Focus()
+            MessageBox.Show("testo completato") : TextBox4.Visible = True : Button1.Text = attenzione & vbCrLf & "Copia il dato n.4 " : TextBox4.Focus()
 
         End If
 
@@ -298,7 +298,7 @@ Public Class esamedati
             btnAttenzione.Visible = True
             ' btnAttenzione stays visible after this, and TextBox9 only changes its text to ask
             ' for x.
-            btnAttenzione.Text = " Questo numero" & Chr(13) & Chr(10) & "è ancora da trovare." & Chr(13) & Chr(10) & "Devi scrivere y"
+            btnAttenzione.Text = " Questo numero" & vbCrLf & "è ancora da trovare." & vbCrLf & "Devi scrivere y"
 
 
         End If
@@ -328,7 +328,7 @@ Public Class esamedati
             MessageBox.Show("Continua, ho corretto l'errore")
         ElseIf TextBox1.Text = testo Then
             MessageBox.Show("testo completato") : TextBox3.Visible = False : TextBox2.Visible = True : TextBox2.Focus()
-            Button1.Text = attenzione & Chr(13) & Chr(10) & "Copia il dato n.2 "
+            Button1.Text = attenzione & vbCrLf & "Copia il dato n.2 "
 
         End If
 
@@ -366,7 +366,7 @@ Public Class esamedati
             TextBox10.BackColor = Color.Azure
             TextBox10.Focus()
             Button1.Visible = False
-            btnAttenzione.Text = " Anche questo numero" & Chr(13) & Chr(10) & "è ancora da trovare." & Chr(13) & Chr(10) & "Devi scrivere x"
+            btnAttenzione.Text = " Anche questo numero" & vbCrLf & "è ancora da trovare." & vbCrLf & "Devi scrivere x"
 
         End If
 
