@@ -37,7 +37,7 @@ Partial Class RAGIONAMENTO
         Me.LblDomanda = New System.Windows.Forms.Label()
         Me.lblAddUno = New System.Windows.Forms.Label()
         Me.lblAddDue = New System.Windows.Forms.Label()
-        Me.LblCrrezione = New System.Windows.Forms.Label()
+        Me.LblCorrezione = New System.Windows.Forms.Label()
         Me.LBLcOMMENTO = New System.Windows.Forms.Label()
         Me.lblAdd2bis = New System.Windows.Forms.Label()
         Me.btnEsco = New System.Windows.Forms.Button()
@@ -228,18 +228,18 @@ Partial Class RAGIONAMENTO
         Me.lblAddDue.Text = "Label2"
         Me.lblAddDue.Visible = False
         '
-        'LblCrrezione
+        'LblCorrezione
         '
-        Me.LblCrrezione.AutoSize = True
-        Me.LblCrrezione.BackColor = System.Drawing.Color.Snow
-        Me.LblCrrezione.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LblCrrezione.Location = New System.Drawing.Point(50, 253)
-        Me.LblCrrezione.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
-        Me.LblCrrezione.Name = "LblCrrezione"
-        Me.LblCrrezione.Size = New System.Drawing.Size(100, 24)
-        Me.LblCrrezione.TabIndex = 16
-        Me.LblCrrezione.Text = "correzione"
-        Me.LblCrrezione.Visible = False
+        Me.LblCorrezione.AutoSize = True
+        Me.LblCorrezione.BackColor = System.Drawing.Color.Snow
+        Me.LblCorrezione.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LblCorrezione.Location = New System.Drawing.Point(50, 253)
+        Me.LblCorrezione.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.LblCorrezione.Name = "LblCorrezione"
+        Me.LblCorrezione.Size = New System.Drawing.Size(100, 24)
+        Me.LblCorrezione.TabIndex = 16
+        Me.LblCorrezione.Text = "correzione"
+        Me.LblCorrezione.Visible = False
         '
         'LBLcOMMENTO
         '
@@ -284,7 +284,7 @@ Partial Class RAGIONAMENTO
         Me.Controls.Add(Me.btnEsco)
         Me.Controls.Add(Me.lblAdd2bis)
         Me.Controls.Add(Me.LBLcOMMENTO)
-        Me.Controls.Add(Me.LblCrrezione)
+        Me.Controls.Add(Me.LblCorrezione)
         Me.Controls.Add(Me.lblAddDue)
         Me.Controls.Add(Me.lblAddUno)
         Me.Controls.Add(Me.LblDomanda)
@@ -323,7 +323,7 @@ Partial Class RAGIONAMENTO
     Friend WithEvents LblDomanda As System.Windows.Forms.Label
     Friend WithEvents lblAddUno As System.Windows.Forms.Label
     Friend WithEvents lblAddDue As System.Windows.Forms.Label
-    Friend WithEvents LblCrrezione As System.Windows.Forms.Label
+    Friend WithEvents LblCorrezione As System.Windows.Forms.Label
     Friend WithEvents LBLcOMMENTO As System.Windows.Forms.Label
     Friend WithEvents lblAdd2bis As System.Windows.Forms.Label
     Friend WithEvents btnEsco As System.Windows.Forms.Button

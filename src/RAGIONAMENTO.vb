@@ -196,7 +196,7 @@ Public Class RAGIONAMENTO
             Else
                 Label1.Visible = False
             End If
-            LblCrrezione.Visible = False
+            LblCorrezione.Visible = False
 
             LblDomanda.Visible = True
             ' Both sides are upper-cased (here and after the InputBox), so word answers given in
@@ -217,7 +217,7 @@ Public Class RAGIONAMENTO
             ' The box is placed relative to the form's Left and Top, so it opens over the lower
             ' part of the form.
             rispostaUtente = InputBox((DOMANDA + vbCrLf + domSingola), "CIAO", "Scrivi qui  ", Left + 50, Top + 500)
-            LblCrrezione.Visible = False
+            LblCorrezione.Visible = False
             rispostaUtente = UCase(rispostaUtente)
             If rispostaUtente = "C" Then
                 Application.Exit()
@@ -247,14 +247,14 @@ Public Class RAGIONAMENTO
                 End If
 
 
-                LblCrrezione.Visible = True
-                LblCrrezione.Text = "  La risposta corretta è questa " + vbCrLf + risposta
-                LblCrrezione.Text = (LblCrrezione.Text + vbCrLf + "tu hai scritto " + vbCrLf + rispostaUtente)
+                LblCorrezione.Visible = True
+                LblCorrezione.Text = "  La risposta corretta è questa " + vbCrLf + risposta
+                LblCorrezione.Text = (LblCorrezione.Text + vbCrLf + "tu hai scritto " + vbCrLf + rispostaUtente)
                 MessageBox.Show(" ERRATO")
 
             End If
         Loop
-        LblCrrezione.Visible = False
+        LblCorrezione.Visible = False
         LblDomanda.Visible = True
         Label1.Visible = True
     End Sub

@@ -146,7 +146,7 @@ Public Class FormsTests
         Assert.Equal(Pupil.Questions(0), Pupil.Questions(2))
         Assert.Equal({" ERRATO", " ERRATO"}, Pupil.Messages.Skip(1).Take(2))
         Assert.Equal(2, Pupil.Messages.Where(Function(m) m = " ERRATO").Count())
-        Assert.Contains("ADDIZIONE" & vbCrLf & "tu hai scritto " & vbCrLf & "SOTTRAZIONE", form.LblCrrezione.Text)
+        Assert.Contains("ADDIZIONE" & vbCrLf & "tu hai scritto " & vbCrLf & "SOTTRAZIONE", form.LblCorrezione.Text)
         Assert.Equal(35, Pupil.Messages.Where(Function(m) m = "GIUSTO ").Count())
         Assert.True(form.btnEsco.Visible)
 
