@@ -65,7 +65,7 @@ Public Class RAGIONAMENTO
     Dim evidenziaDati As Integer = 0
     Dim numCar As Integer
 
-    Private Sub Form3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub RAGIONAMENTO_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
     End Sub
 
@@ -113,7 +113,7 @@ Public Class RAGIONAMENTO
         LBLcOMMENTO.Visible = True
     End Sub
 
-    Private Sub lablDatox_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblDatox.Click
+    Private Sub lblDatox_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblDatox.Click
 
         lblDatox.Text = (numdatox + "  " + datox)
 
