@@ -136,7 +136,7 @@ Public Class RAGIONAMENTO
     End Sub
     Private Sub LblDato1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LblDato1.Click
 
-        LBLcOMMENTO.Text = (" Penso di usare  il numero di  " + dato1) + ("," + vbCrLf + "che è " + (CStr(numDato1))) + "."
+        LBLcOMMENTO.Text = (" Penso di usare  il numero di  " + dato1) + ("," + vbCrLf + "che è " + CStr(numDato1)) + "."
 
         LblDato1.Text = (CStr(numDato1) + "  " + dato1)
 
@@ -318,7 +318,7 @@ Public Class RAGIONAMENTO
             lblAdd2bis.Text = (primOperazione & "  " & numRisul1)
             ' risposta is a String, so the Integer is converted to its digits ("276") before the
             ' comparison.
-            risposta = (numRisul1)
+            risposta = numRisul1
 
 
             controllo()
@@ -337,7 +337,7 @@ Public Class RAGIONAMENTO
 
 
             ' The label for y now shows its value 276, replacing the letter.
-            LblDatoy2.Text = CStr((numRisul1)) + " " + datoy
+            LblDatoy2.Text = CStr(numRisul1) + " " + datoy
             LblDomanda.Visible = False
 
 
@@ -352,7 +352,7 @@ Public Class RAGIONAMENTO
             ' y is replaced in the first scheme too, so x = 276 + 200 can be shown.
             LblDatoy.Text = CStr(numRisul1) + " " + datoy
 
-            risposta = (numRisul2)
+            risposta = numRisul2
 
             domSingola = "Scrivi il risultato di " + vbCrLf & secondOperazione
             lblAddUno.Text = (secondOperazione & "  " & numRisul2)
@@ -370,7 +370,7 @@ Public Class RAGIONAMENTO
             LblDomanda.Visible = True
 
 
-            risposta = CStr((numRisul2))
+            risposta = CStr(numRisul2)
             domSingola = "Numero  di " + datox
             controllo()
             If rispostaUtente = "C" Then
@@ -412,7 +412,7 @@ Public Class RAGIONAMENTO
 
             ' Inverse operations check the same data: 476 - 200 = 276, 476 - 276 = 200, 276 : 46 =
             ' 6, 276 : 6 = 46. They hold only while the results stay consistent with the data.
-            risposta = (numRisul1)
+            risposta = numRisul1
             domSingola = ("risultato di  " + CStr(numRisul2) + segnoInversoUno + CStr(numDato1))
             controllo()
             If rispostaUtente = "C" Then
